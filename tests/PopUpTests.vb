@@ -107,6 +107,10 @@ Public Class PopUpTests
     <InlineData(True)>
     <InlineData(False)>
     Public Sub CloseClosesThePopUpAndItsHost(ByVal byButton As Boolean)
+        Type("txtZipCode1", "20001")
+        Click("btnCalculate")
+        Click("btnClear")
+
         If byButton Then
             Click("btnClose")
         Else

@@ -17,6 +17,14 @@ Namespace Global.TALMEBEX.Infrastructure.Layout
             Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblBaseStatus, Me.lblModifiedUser, Me.lblModifiedDate})
         End Sub
 
+        ''' <summary>
+        ''' A close checks only the boxes that a user can enter: Mono's close validates every child,
+        ''' the disabled result boxes too, where .NET Framework checks only the focused one.
+        ''' </summary>
+        Public Overrides Function ValidateChildren() As Boolean
+            Return Me.ValidateChildren(ValidationConstraints.Enabled)
+        End Function
+
     End Class
 
 End Namespace

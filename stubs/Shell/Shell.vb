@@ -31,13 +31,13 @@ Public Module Shell
     End Function
 
     ''' <summary>
-    ''' The pop-up with its presenter, in a host window that closes when the pop-up does.
+    ''' The pop-up with its presenter, in a host window that closes once the pop-up's own close has finished.
     ''' </summary>
     Public Function CreateHost(ByVal presenter As VendorParticipantRatioPopUpPresenter) As Form
         Dim popUp As New VendorParticipantRatioPopUp() With {.Presenter = presenter}
         Dim host As New Form() With {.Text = popUp.Text, .ClientSize = popUp.Size}
         host.Controls.Add(popUp)
-        AddHandler popUp.FormClosed, Sub() host.Close()
+        AddHandler popUp.FormClosed, Sub() host.BeginInvoke(New MethodInvoker(AddressOf host.Close))
         popUp.Show()
         Return host
     End Function
