@@ -71,29 +71,39 @@ Partial Public Class VendorParticipantRatioPopUp
 
     Public Sub BindData() Implements IVendorParticipantRatioPopUp.BindData
 
-        ' A Ratio that is Nothing leaves that row's binding source on whatever it was bound to
-        ' before.
+        ' A Ratio that is Nothing binds that row to an empty list of ratios, so it shows nothing.
         If Not IsNothing(Me._presenter.Ratio1) Then
             Me.bsRatio1.DataSource = Me._presenter.Ratio1
+        Else
+            Me.bsRatio1.DataSource = GetType([Interface].BusinessEntities.cVendorParticipantRatio)
         End If
         If Not IsNothing(Me._presenter.Ratio2) Then
             Me.bsRatio2.DataSource = Me._presenter.Ratio2
+        Else
+            Me.bsRatio2.DataSource = GetType([Interface].BusinessEntities.cVendorParticipantRatio)
         End If
         If Not IsNothing(Me._presenter.Ratio3) Then
             Me.bsRatio3.DataSource = Me._presenter.Ratio3
+        Else
+            Me.bsRatio3.DataSource = GetType([Interface].BusinessEntities.cVendorParticipantRatio)
         End If
         If Not IsNothing(Me._presenter.Ratio4) Then
             Me.bsRatio4.DataSource = Me._presenter.Ratio4
+        Else
+            Me.bsRatio4.DataSource = GetType([Interface].BusinessEntities.cVendorParticipantRatio)
         End If
         If Not IsNothing(Me._presenter.Ratio5) Then
             Me.bsRatio5.DataSource = Me._presenter.Ratio5
+        Else
+            Me.bsRatio5.DataSource = GetType([Interface].BusinessEntities.cVendorParticipantRatio)
         End If
 
     End Sub
 
     Private Sub btnCalculate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
 
-        ' Finally unlocks the mouse even if validation or the service call throws.
+        ' Finally unlocks the mouse and resets the cursor even if validation or the service call
+        ' throws.
         Try
 
             'lock mouse use
@@ -119,10 +129,10 @@ Partial Public Class VendorParticipantRatioPopUp
 
             End If
 
+        Finally
+
             'Show default cursor
             Me.Cursor = Cursors.Default
-
-        Finally
 
             'unlock mouse use
             Me._presenter.CallUnLockMouse()

@@ -231,8 +231,8 @@ Public Class VendorParticipantRatioPopUpPresenter
 		_dataSet = _service.GetVendorParticipantRatios(ZipCode1, ZipCode2, ZipCode3, ZipCode4, ZipCode5)
 		_ratioDatasetEntity = _translator.Translate(Of cVendorParticipantRatioDatasetEntity)(_dataSet)
 
-		' When the service returns no rows, Ratio1 to Ratio5 keep the values from the previous
-		' call.
+		' When the service returns no rows, Ratio1 to Ratio5 are cleared, so no ratio from the
+		' previous call is kept.
 		If _ratioDatasetEntity.cVendorParticipantRatioList.Count > 0 Then
 			_errorHashTable = New Hashtable()
 			_errorHashTable.Add("ZipCode", ZipCode1)
@@ -254,6 +254,12 @@ Public Class VendorParticipantRatioPopUpPresenter
 			_errorHashTable.Clear()
 			_errorHashTable.Add("ZipCode", ZipCode5)
 			Me.Ratio5 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_errorHashTable)
+		Else
+			Me.Ratio1 = Nothing
+			Me.Ratio2 = Nothing
+			Me.Ratio3 = Nothing
+			Me.Ratio4 = Nothing
+			Me.Ratio5 = Nothing
 		End If
 		For Each _WICValidation As WICValidationResult In results
 			_Error = errorService.GetErrorMessage(Convert.ToInt32(_WICValidation.Message))

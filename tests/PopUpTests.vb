@@ -74,6 +74,21 @@ Public Class PopUpTests
         Assert.Equal({"20003", "3", "12", "29", "20", "48", "5", "12", "3", "7", "2", "5", "42", "1:14"}, Row(3))
     End Sub
 
+    <Theory>
+    <InlineData("99999", "")>
+    <InlineData("99999", "20002")>
+    <InlineData("", "20002")>
+    Public Sub ARecalculationKeepsNoRatioOfAZipCodeNoLongerEntered(ByVal zipCode1 As String, ByVal zipCode2 As String)
+        Type("txtZipCode1", "20001")
+        Click("btnCalculate")
+        Type("txtZipCode1", zipCode1)
+        Type("txtZipCode2", zipCode2)
+        Click("btnCalculate")
+
+        Assert.Equal({zipCode1, "", "", "", "", "", "", "", "", "", "", "", "", ""}, Row(1))
+        Assert.Equal(0, _popUp.Controls("txtInfant1").DataBindings("Text").BindingManagerBase.Count)
+    End Sub
+
     <Fact>
     Public Sub AZipCodeOfFourDigitsIsRefusedUntilItHasFive()
         Type("txtZipCode1", "2000")
