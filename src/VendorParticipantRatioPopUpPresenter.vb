@@ -38,7 +38,7 @@ Public Class VendorParticipantRatioPopUpPresenter
 	''' this presenter's work item.
 	''' </summary>
 	<EventPublication("ShowMessages", PublicationScope.Global)> _
-	Public Event SendMessages As EventHandler(Of talmebex.Infrastructure.Interface.EventArgs(Of ClientList(Of cErrorMessage)))
+	Public Event SendMessages As EventHandler(Of TALMEBEX.Infrastructure.Interface.EventArgs(Of ClientList(Of cErrorMessage)))
 
 	''' <summary>
 	''' ObjectBuilder fills both parameters from the registered services when it creates the
@@ -219,7 +219,7 @@ Public Class VendorParticipantRatioPopUpPresenter
 		Dim _dataSet As TALMEBEX.Services.VendorManagement.BusinessObjects.VendorParticipantRatioDatasetEntity
 		Dim zipCodeList As New List(Of String)
 		Dim _ratioDatasetEntity As cVendorParticipantRatioDatasetEntity
-		Dim _errorHashTable As Hashtable
+		Dim _searchCriteria As Hashtable
 		_strErrorMsg.Length = 0
 		Dim _Error As cErrorMessage
 		Dim errorService As IErrorMessageService = WorkItem.Services.Get(Of IErrorMessageService)(True)
@@ -234,26 +234,26 @@ Public Class VendorParticipantRatioPopUpPresenter
 		' When the service returns no rows, Ratio1 to Ratio5 are cleared, so no ratio from the
 		' previous call is kept.
 		If _ratioDatasetEntity.cVendorParticipantRatioList.Count > 0 Then
-			_errorHashTable = New Hashtable()
-			_errorHashTable.Add("ZipCode", ZipCode1)
-			Me.Ratio1 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_errorHashTable)
+			_searchCriteria = New Hashtable()
+			_searchCriteria.Add("ZipCode", ZipCode1)
+			Me.Ratio1 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_searchCriteria)
 			' Hashtable.Add throws on a duplicate key, so the table must be cleared before
 			' "ZipCode" is added again.
-			_errorHashTable.Clear()
-			_errorHashTable.Add("ZipCode", ZipCode2)
-			Me.Ratio2 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_errorHashTable)
+			_searchCriteria.Clear()
+			_searchCriteria.Add("ZipCode", ZipCode2)
+			Me.Ratio2 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_searchCriteria)
 
-			_errorHashTable.Clear()
-			_errorHashTable.Add("ZipCode", ZipCode3)
-			Me.Ratio3 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_errorHashTable)
+			_searchCriteria.Clear()
+			_searchCriteria.Add("ZipCode", ZipCode3)
+			Me.Ratio3 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_searchCriteria)
 
-			_errorHashTable.Clear()
-			_errorHashTable.Add("ZipCode", ZipCode4)
-			Me.Ratio4 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_errorHashTable)
+			_searchCriteria.Clear()
+			_searchCriteria.Add("ZipCode", ZipCode4)
+			Me.Ratio4 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_searchCriteria)
 
-			_errorHashTable.Clear()
-			_errorHashTable.Add("ZipCode", ZipCode5)
-			Me.Ratio5 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_errorHashTable)
+			_searchCriteria.Clear()
+			_searchCriteria.Add("ZipCode", ZipCode5)
+			Me.Ratio5 = _ratioDatasetEntity.cVendorParticipantRatioList.FindFirstInTheList(_searchCriteria)
 		Else
 			Me.Ratio1 = Nothing
 			Me.Ratio2 = Nothing
@@ -269,7 +269,7 @@ Public Class VendorParticipantRatioPopUpPresenter
 		Next
 
 		' The event is raised on every call, even when the list is empty.
-		RaiseEvent SendMessages(Me, New TALMEBEX.Infrastructure.Interface.EventArgs(Of ClientList(Of talmebex.ErrorMessageController.Interface.BusinessEntities.cErrorMessage))(_errors))
+		RaiseEvent SendMessages(Me, New TALMEBEX.Infrastructure.Interface.EventArgs(Of ClientList(Of TALMEBEX.ErrorMessageController.Interface.BusinessEntities.cErrorMessage))(_errors))
 		Return (_errors.Count = 0)
 	End Function
 
