@@ -114,9 +114,7 @@ Partial Public Class VendorParticipantRatioPopUp
 
 
             'Check the validation now
-            Dim clear As Boolean = Me._presenter.Validate
-
-            If clear Then
+            If Me._presenter.Validate Then
 
                 'Clear out fields
                 Me.ClearFields()
@@ -168,7 +166,7 @@ Partial Public Class VendorParticipantRatioPopUp
             If TypeOf ctrl Is System.Windows.Forms.TextBox Then
                 ' Skips every text box whose name starts with "txtZipCode", so entered zip codes
                 ' survive a calculation. Only direct children of the form are visited.
-                If Mid(ctrl.Name.ToString, 1, 10) = "txtZipCode" Then
+                If Mid(ctrl.Name, 1, 10) = "txtZipCode" Then
                 Else
                     ctrl.Text = ""
                 End If
